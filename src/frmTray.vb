@@ -41,6 +41,8 @@ Public Class frmTray
         ReadTasks()
         ' Exact match only: any other or extra argument shows the main form.
         If Command() = "-startup" Then
+            If Tasks Is Nothing Then
+            Else
             For I = 0 To Tasks.Length - 1
                 ' Type 3 runs on every start. Type 1 runs on start only if its date is today, and
                 ' its time is ignored.
@@ -58,6 +60,7 @@ Public Class frmTray
                     End If
                 End If
             Next I
+            End If
         Else
             ShowMainForm()
         End If

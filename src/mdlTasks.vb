@@ -123,7 +123,7 @@ Module mdlTasks
         Dim TmpData As String
         Dim First_Task As Boolean = True
         Dim NewData As String = ""
-        TmpData = ChrW(1)
+        TmpData = ChrW(1) & "|"
 
         For Each T As Task In Tasks
             If First_Task = False Then
@@ -268,7 +268,7 @@ Module mdlTasks
                             My.Computer.FileSystem.RenameFile(Tasks(TaskIndex).ActionString.Split("|".ToCharArray)(0), _
                                                               Tasks(TaskIndex).ActionString.Split("|".ToCharArray)(1))
                         Case 2
-                            My.Computer.FileSystem.DeleteFile(AppDomain.CurrentDomain.BaseDirectory & Tasks(TaskIndex).ActionString)
+                            My.Computer.FileSystem.DeleteFile(Tasks(TaskIndex).ActionString)
                     End Select
             End Select
 
