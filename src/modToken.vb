@@ -21,7 +21,7 @@ Module modToken
     End Structure
 
     Private Declare Function OpenProcessToken Lib "advapi32.dll" (ByVal ProcessHandle As IntPtr, ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Boolean
-    Private Declare Unicode Function LookupPrivilegeValue Lib "advapi32.dll" (ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
+    Private Declare Function LookupPrivilegeValue Lib "advapi32.dll" Alias "LookupPrivilegeValueA" (ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
     Private Declare Function AdjustTokenPrivileges Lib "advapi32.dll" (ByVal TokenHandle As IntPtr, ByVal DisableAllPrivileges As Boolean, ByRef NewState As TOKEN_PRIVILEGES, ByVal BufferLength As Integer, ByVal PreviousState As IntPtr, ByVal ReturnLength As IntPtr) As Boolean
     Private Declare Function ExitWindowsEx Lib "user32.dll" (ByVal uFlags As Integer, ByVal dwReason As Integer) As Boolean
 
@@ -35,7 +35,7 @@ Module modToken
         If OpenProcessToken(System.Diagnostics.Process.GetCurrentProcess.Handle, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, Token) Then
             Privileges.PrivilegeCount = 1
             Privileges.Attributes = SE_PRIVILEGE_ENABLED
-            LookupPrivilegeValue(Nothing, SE_SHUTDOWN_NAME, Privileges.Luid)
+            LookupPrivilegeValue("", SE_SHUTDOWN_NAME, Privileges.Luid)
             AdjustTokenPrivileges(Token, False, Privileges, 0, IntPtr.Zero, IntPtr.Zero)
         End If
         If Not ExitWindowsEx(Flags, 0) Then Throw New System.ComponentModel.Win32Exception()

@@ -1,5 +1,5 @@
 /* Stand-in for the Windows functions that src/modToken.vb calls in advapi32.dll
- * (OpenProcessToken, LookupPrivilegeValueW, AdjustTokenPrivileges) and user32.dll
+ * (OpenProcessToken, LookupPrivilegeValueA, AdjustTokenPrivileges) and user32.dll
  * (ExitWindowsEx). Built as libadvapi32.so and libuser32.so for Mono's DllImport.
  * It shuts nothing down: every call succeeds, and ExitWindowsEx reports the request
  * (shut down, restart or log off, with its flags) as one line on standard error and,
@@ -14,7 +14,7 @@ int OpenProcessToken(void *process, unsigned int access, void **token)
     return 1;
 }
 
-int LookupPrivilegeValueW(const void *system, const void *name, long long *luid)
+int LookupPrivilegeValueA(const void *system, const void *name, long long *luid)
 {
     (void)system; (void)name;
     *luid = 19; /* the shutdown privilege's LUID on Windows */
