@@ -31,19 +31,17 @@ Partial Public Class JobTests
 
     <Test>
     Public Sub StartupArgument_RunsStartupAndTodaysTasks()
-        Dim Src = MakeFile("src.txt")
-        AddTask("Açılışta", 3, Date.Now, 4, 0, Src & "|" & Work & "startup.txt")
-        AddTask("Bugün", 1, Date.Today, 4, 0, Src & "|" & Work & "today.txt")
-        AddTask("Yarın", 1, Date.Today.AddDays(1), 4, 0, Src & "|" & Work & "tomorrow.txt")
-        Dim Off = AddTask("Kapalı", 3, Date.Now, 4, 0, Src & "|" & Work & "disabled.txt")
+        CopyTask("startup", 3, Date.Now)
+        CopyTask("today", 1, Date.Today)
+        CopyTask("tomorrow", 1, Date.Today.AddDays(1))
+        Dim Off = CopyTask("disabled", 3, Date.Now)
         mdlTasks.Tasks(Off).Enabled = False
         mdlTasks.UpdateTasks()
         Dim App = StartProgram("-startup")
         Try
-            Assert.IsTrue(PumpUntil(Function() IO.File.Exists(Work & "startup.txt") And IO.File.Exists(Work & "today.txt"), 20000))
+            Assert.IsTrue(PumpUntil(Function() Ran("startup") And Ran("today"), 20000))
             Thread.Sleep(500)
-            Assert.IsFalse(IO.File.Exists(Work & "tomorrow.txt"))
-            Assert.IsFalse(IO.File.Exists(Work & "disabled.txt"))
+            Assert.IsFalse(Ran("tomorrow") Or Ran("disabled"))
             Assert.IsFalse(App.HasExited)
         Finally
             App.Kill()
