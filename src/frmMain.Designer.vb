@@ -589,7 +589,7 @@ Partial Class frmMain
         '
         Me.grpCant.Controls.Add(Me.lblNoPermission)
         Me.grpCant.Controls.Add(Me.lblNoPermissionsTitle)
-        Me.grpCant.Location = New System.Drawing.Point(1, 0)
+        Me.grpCant.Location = New System.Drawing.Point(172, 45)
         Me.grpCant.Name = "grpCant"
         Me.grpCant.Size = New System.Drawing.Size(552, 461)
         Me.grpCant.TabIndex = 19
@@ -620,7 +620,6 @@ Partial Class frmMain
         '
         'grpHelp
         '
-        Me.grpHelp.Controls.Add(Me.grpCant)
         Me.grpHelp.Location = New System.Drawing.Point(172, 45)
         Me.grpHelp.Name = "grpHelp"
         Me.grpHelp.Size = New System.Drawing.Size(552, 461)
@@ -725,6 +724,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.btnCalendar)
         Me.Controls.Add(Me.lblNoHelpForNow)
         Me.Controls.Add(Me.grpHelp)
+        Me.Controls.Add(Me.grpCant)
         Me.Controls.Add(Me.grpSettings)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle

@@ -48,10 +48,10 @@ Public Class frmMain
     End Sub
 
     Private Sub FlushMemory()
-        ' Finalizers run before the trim so that the memory they release is included.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
         If (Environment.OSVersion.Platform = PlatformID.Win32NT) Then
+            ' Finalizers run before the trim so that the memory they release is included.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
             SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
         End If
     End Sub

@@ -20,6 +20,7 @@ Public Class frmPassword
                 Me.Close()
             Else
                 ' Exit mode ends the whole application, not just this dialog.
+                frmTray.ntiTray.Visible = False
                 Application.Exit()
             End If
         Else

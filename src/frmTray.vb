@@ -122,6 +122,7 @@ Public Class frmTray
 
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         If My.Settings.PasswordType = 0 Or PasswordSet() = False Then
+            ntiTray.Visible = False
             Application.Exit()
         Else
             frmPassword.Show()

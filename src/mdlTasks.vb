@@ -209,6 +209,7 @@ Module mdlTasks
         Try
             If Tasks(TaskIndex).One_Time Then
                 Tasks(TaskIndex).Enabled = False
+                UpdateTasks()
             End If
 
             If NeedConfirm Then

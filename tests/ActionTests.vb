@@ -28,6 +28,9 @@ Partial Public Class JobTests
         End Try
         Assert.IsFalse(Ran("tomorrow") Or Ran("off"))
         Assert.IsFalse(mdlTasks.Tasks(Once).Enabled)
+        mdlTasks.Tasks = Nothing
+        mdlTasks.ReadTasks()
+        Assert.IsFalse(mdlTasks.Tasks(Once).Enabled)
     End Sub
 
     <Test>

@@ -57,9 +57,11 @@ Partial Public Class JobTests
             Assert.AreEqual("Yanlış Şifre.", .lblPasswordCant.Text)
             .btnTasks.PerformClick()
             Assert.IsFalse(.grpTasks.Visible)
+            Assert.IsTrue(.grpCant.Visible)
             .txtPasswordSide.Text = "gizli"
             .btnVerification.PerformClick()
             Assert.IsTrue(.grpCalendar.Visible)
+            Assert.IsFalse(.grpCant.Visible)
             Assert.IsTrue(.btnAdd.Enabled)
         End With
         ' Locking changes only lets the tasks be seen, not the settings.
