@@ -10,7 +10,7 @@ Public Class frmMain
     ''' Passing -1 for both sizes asks Windows to trim the process working set; FlushMemory uses it
     ''' for that.
     ''' </summary>
-    Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
+    Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As IntPtr, ByVal maximumWorkingSetSize As IntPtr) As Integer
     ''' <summary>
     ''' The side buttons show black text while hovered and gray otherwise; frmMain_Load sets the
     ''' gray starting state.
@@ -52,7 +52,7 @@ Public Class frmMain
             ' Finalizers run before the trim so that the memory they release is included.
             GC.Collect()
             GC.WaitForPendingFinalizers()
-            SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
+            SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, New IntPtr(-1), New IntPtr(-1))
         End If
     End Sub
     Private Sub UpdateSettingsGroup()
@@ -168,6 +168,9 @@ Public Class frmMain
     Private Sub lsvTasksCal_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lsvTasksCal.ItemCheck
         ' ItemCheck fires before the box changes, so the new state comes from e.NewValue. Tag
         ' indexes mdlTasks.Tasks directly.
+        ' Type 2 without verification keeps the box as it is, as it keeps Edit and Remove
+        ' disabled. Boxes set to the task's own state (LoadTasks, DateSelected) still pass.
+        If My.Settings.PasswordType = 2 And Allowed = False And Tasks(lsvTasksCal.Items(e.Index).Tag).Enabled <> (e.NewValue = CheckState.Checked) Then e.NewValue = e.CurrentValue : Exit Sub
         If e.NewValue = CheckState.Checked Then
             Tasks(lsvTasksCal.Items(e.Index).Tag).Enabled = True
             lsvTasksCal.Items(e.Index).ForeColor = Color.Black
@@ -250,14 +253,17 @@ Public Class frmMain
         ' The new task starts on the day selected in the calendar.
         fta.dtpDate.Value = clnCalendar.SelectionRange.Start
         fta.ShowDialog(Me)
+        fta.Dispose()
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim fta As New frmAddTask
         fta.ShowDialog(Me)
+        fta.Dispose()
     End Sub
 
     Private Sub lsvTasks_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lsvTasks.ItemCheck
+        If My.Settings.PasswordType = 2 And Allowed = False And Tasks(lsvTasks.Items(e.Index).Tag).Enabled <> (e.NewValue = CheckState.Checked) Then e.NewValue = e.CurrentValue : Exit Sub
         If e.NewValue = CheckState.Checked Then
             Tasks(lsvTasks.Items(e.Index).Tag).Enabled = True
             lsvTasks.Items(e.Index).ForeColor = Color.Black
@@ -291,6 +297,7 @@ Public Class frmMain
         Dim cta As New frmAddTask
         cta.Edit(lsvTasks.Items(lsvTasks.SelectedItems(0).Index).Tag)
         cta.ShowDialog(Me)
+        cta.Dispose()
     End Sub
 
     Private Sub btnCalEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalEdit.Click
@@ -298,6 +305,7 @@ Public Class frmMain
         Dim cta As New frmAddTask
         cta.Edit(lsvTasksCal.Items(lsvTasksCal.SelectedItems(0).Index).Tag)
         cta.ShowDialog(Me)
+        cta.Dispose()
     End Sub
     Private Sub btnSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSettings.Click
         ChangeGroup(grpSettings)
@@ -377,6 +385,7 @@ Public Class frmMain
             ' False means no exception is raised when the value is already absent.
             Reg.DeleteValue("FastShoutDownTimer", False)
         End If
+        Reg.Close()
     End Sub
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click

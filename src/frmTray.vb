@@ -35,6 +35,7 @@ Public Class frmTray
             ' False means no error if the value is already absent.
             ActualReg.DeleteValue("FastShoutDownTimer", False)
         End If
+        ActualReg.Close()
         ntiTray.BalloonTipIcon = System.Windows.Forms.ToolTipIcon.Info
         ntiTray.Icon = Me.Icon
         My.Application.ChangeCulture("en-US")
@@ -108,6 +109,7 @@ Public Class frmTray
             'Show add task
             Dim f As New frmAddTask
             f.ShowDialog(Me)
+            f.Dispose()
         Else
             ' Init runs after Show and sets the mode that OK acts on.
             frmPassword.Show()

@@ -12,18 +12,21 @@ Module mdlPassword
             Else
                 PasswordSet = True
             End If
+            objRegistry.Close()
         Else
             PasswordSet = False
         End If
     End Function
 
     Public Function PasswordVerification(ByVal Password As String) As Boolean
-        If Registry.CurrentUser.OpenSubKey("Software\TasksScheduler", True).GetValue("StartupObject").ToString = _
+        Dim objRegistry As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\TasksScheduler", True)
+        If objRegistry.GetValue("StartupObject").ToString = _
             EncryptPassword(Password) Then
             PasswordVerification = True
         Else
             PasswordVerification = False
         End If
+        objRegistry.Close()
     End Function
 
     Public Password As String
@@ -33,10 +36,11 @@ Module mdlPassword
         If objRegistry IsNot Nothing Then
             objRegistry.SetValue("StartupObject", EncryptPassword(Password))
         Else
-            Registry.CurrentUser.CreateSubKey("Software\TasksScheduler")
+            Registry.CurrentUser.CreateSubKey("Software\TasksScheduler").Close()
             objRegistry = Registry.CurrentUser.OpenSubKey("Software\TasksScheduler", True)
             objRegistry.SetValue("StartupObject", EncryptPassword(Password))
         End If
+        objRegistry.Close()
     End Sub
 
     Private Function EncryptPassword(ByVal Password As String) As String

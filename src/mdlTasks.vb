@@ -250,8 +250,11 @@ Module mdlTasks
                     End Select
                 Case 1 'Run
                     My.Computer.FileSystem.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "run.bat", Tasks(TaskIndex).ActionString, False)
-                    System.Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory & "run.bat")
-                    My.Computer.FileSystem.DeleteFile(AppDomain.CurrentDomain.BaseDirectory & "run.bat")
+                    ' The command interpreter reads the batch file while it runs, so the file is
+                    ' deleted when the process has ended.
+                    Dim RunProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory & "run.bat")
+                    AddHandler RunProcess.Exited, Sub() System.IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "run.bat")
+                    RunProcess.EnableRaisingEvents = True
                 Case 2 'TaskManager Kill
                     System.Diagnostics.Process.GetProcessesByName(Tasks(TaskIndex).ActionString)(0).Kill()
                 Case 3 'Message

@@ -64,12 +64,16 @@ Partial Public Class JobTests
             Assert.IsFalse(.grpCant.Visible)
             Assert.IsTrue(.btnAdd.Enabled)
         End With
-        ' Locking changes only lets the tasks be seen, not the settings.
+        ' Locking changes only lets the tasks be seen, not the settings, nor switched on or off.
         FastShoutDownTimer.My.Settings.PasswordType = 2
+        AddTask("Bugün", 0, Date.Now, 3, 0, "a")
         ReopenMain()
         With P.Forms.frmMain
             .btnTasks.PerformClick()
             Assert.IsTrue(.grpTasks.Visible)
+            .lsvTasks.Items(0).Checked = False
+            .lsvTasksCal.Items(0).Checked = False
+            Assert.IsTrue(mdlTasks.Tasks(0).Enabled)
             .btnSettings.PerformClick()
             Assert.IsFalse(.grpSettings.Visible)
         End With
