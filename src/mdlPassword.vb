@@ -1,5 +1,3 @@
-#Region "mdlPassword.vb"
-
 Imports Microsoft.Win32
 
 Module mdlPassword
@@ -71,4 +69,3 @@ Module mdlPassword
     End Function
 
 End Module
-#End Region

@@ -1,5 +1,3 @@
-#Region "mdlTasks.vb"
-
 Module mdlTasks
     Public Structure Task
         Dim Name As String
@@ -283,4 +281,3 @@ Module mdlTasks
 
     End Sub
 End Module
-#End Region

@@ -1,5 +1,3 @@
-#Region "modToken.vb"
-
 Imports System.Runtime.InteropServices
 
 Module modToken
@@ -53,4 +51,3 @@ Module modToken
         ExitWindows(EWX_LOGOFF)
     End Sub
 End Module
-#End Region
