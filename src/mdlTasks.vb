@@ -96,57 +96,56 @@ Module mdlTasks
     End Sub
 
     Public Sub ReadTasks()
-        Dim TasksData(2) As String
+        Dim Separators() As String = {ChrW(1), ChrW(2), ChrW(1)}
         Dim I As Integer
-        TasksData = New String() {ChrW(1), ChrW(2), ChrW(1)}
         If My.Computer.FileSystem.FileExists(AppDomain.CurrentDomain.BaseDirectory & "tasks.dat") Then
-            Dim Temp() As String = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "tasks.dat") _
-                                    .Split(TasksData, StringSplitOptions.RemoveEmptyEntries)
-            For I = 0 To Temp.Length - 1
-                AddNewTask(Mid(Temp(I), 2), CInt(Mid(Temp(I + 1), 2)), CDate(Mid(Temp(I + 2), 2)), CBool(Mid(Temp(I + 3), 2)), CBool(Mid(Temp(I + 4), 2)), _
-                           CBool(Mid(Temp(I + 5), 2)), _
-                           Mid(Temp(I + 6), 2), _
-                           CBool(Mid(Temp(I + 7), 2)), _
-                           Mid(Temp(I + 8), 2), _
-                           CInt(Mid(Temp(I + 9), 2)), _
-                           CInt(Mid(Temp(I + 10), 2)), _
-                           CInt(Mid(Temp(I + 11), 2)), _
-                           Mid(Temp(I + 12), 2))
+            Dim Fields() As String = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "tasks.dat") _
+                                    .Split(Separators, StringSplitOptions.RemoveEmptyEntries)
+            For I = 0 To Fields.Length - 1
+                AddNewTask(Mid(Fields(I), 2), CInt(Mid(Fields(I + 1), 2)), CDate(Mid(Fields(I + 2), 2)), CBool(Mid(Fields(I + 3), 2)), CBool(Mid(Fields(I + 4), 2)), _
+                           CBool(Mid(Fields(I + 5), 2)), _
+                           Mid(Fields(I + 6), 2), _
+                           CBool(Mid(Fields(I + 7), 2)), _
+                           Mid(Fields(I + 8), 2), _
+                           CInt(Mid(Fields(I + 9), 2)), _
+                           CInt(Mid(Fields(I + 10), 2)), _
+                           CInt(Mid(Fields(I + 11), 2)), _
+                           Mid(Fields(I + 12), 2))
                 I = I + 12
             Next
         End If
     End Sub
 
     Public Sub UpdateTasks()
-        Dim TmpData As String
+        Dim FieldSeparator As String
         Dim First_Task As Boolean = True
         Dim NewData As String = ""
-        TmpData = ChrW(1) & "|"
+        FieldSeparator = ChrW(1) & "|"
 
         For Each T As Task In Tasks
             If First_Task = False Then
-                NewData = NewData & TmpData
+                NewData = NewData & FieldSeparator
             End If
 
             If First_Task = True Then
                 NewData = NewData & "|"
             End If
 
-            NewData = NewData & T.Name & TmpData
-            NewData = NewData & T.Type & TmpData
-            NewData = NewData & T.WhenDate.ToString("\#%M/dd/yyyy hh:mm:00 tt\#") & TmpData
-            NewData = NewData & CStr(T.Enabled) & TmpData
-            NewData = NewData & CStr(T.One_Time) & TmpData
+            NewData = NewData & T.Name & FieldSeparator
+            NewData = NewData & T.Type & FieldSeparator
+            NewData = NewData & T.WhenDate.ToString("\#%M/dd/yyyy hh:mm:00 tt\#") & FieldSeparator
+            NewData = NewData & CStr(T.Enabled) & FieldSeparator
+            NewData = NewData & CStr(T.One_Time) & FieldSeparator
 
-            NewData = NewData & CStr(T.SoundEnabled) & TmpData
-            NewData = NewData & T.SoundFile & TmpData
+            NewData = NewData & CStr(T.SoundEnabled) & FieldSeparator
+            NewData = NewData & T.SoundFile & FieldSeparator
 
-            NewData = NewData & CStr(T.Prompt) & TmpData
-            NewData = NewData & T.PromptMessage & TmpData
-            NewData = NewData & CStr(T.AutoConfirm) & TmpData
+            NewData = NewData & CStr(T.Prompt) & FieldSeparator
+            NewData = NewData & T.PromptMessage & FieldSeparator
+            NewData = NewData & CStr(T.AutoConfirm) & FieldSeparator
 
-            NewData = NewData & CStr(T.TaskType) & TmpData
-            NewData = NewData & CStr(T.ActionType) & TmpData
+            NewData = NewData & CStr(T.TaskType) & FieldSeparator
+            NewData = NewData & CStr(T.ActionType) & FieldSeparator
             NewData = NewData & T.ActionString
 
             First_Task = False
