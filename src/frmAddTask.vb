@@ -98,7 +98,7 @@ Public Class frmAddTask
                 txtConfirmMessage.Text = .PromptMessage
             End If
             ' An AutoConfirm of 0 means auto-confirm is off.
-            chkAutoConfirm.Checked = IIf(.AutoConfirm = 0, False, True)
+            chkAutoConfirm.Checked = .AutoConfirm <> 0
             If Not .AutoConfirm = 0 Then
                 nudAutoConfirm.Value = .AutoConfirm
             End If

@@ -3,11 +3,10 @@ Imports Microsoft.Win32
 Public Class frmTray
 
     Private Sub ShowMainForm()
-        Dim PasswordType As Integer = My.Settings.PasswordType
         ' An open window is only activated, so its controls are not reloaded from settings.
         If frmMain.Visible = False Then
             frmMain.chkStartup.Checked = My.Settings.OnStartup
-            Select Case PasswordType
+            Select Case My.Settings.PasswordType
                 Case 0
                     frmMain.rdbPasswordNo.Checked = True
                 Case 1
@@ -42,8 +41,7 @@ Public Class frmTray
         ReadTasks()
         ' Exact match only: any other or extra argument shows the main form.
         If Command() = "-startup" Then
-            If Tasks Is Nothing Then
-            Else
+            If Tasks IsNot Nothing Then
             For I = 0 To Tasks.Length - 1
                 ' Type 3 runs on every start. Type 1 runs on start only if its date is today, and
                 ' its time is ignored.
@@ -77,10 +75,8 @@ Public Class frmTray
     ''' a 60-second tick, a task runs only if a tick falls inside its minute.
     ''' </summary>
     Private Sub tmrTasks_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrTasks.Tick
-        Dim CurrentHour As Date = Date.Now
         ntiTray.Visible = True
-        If Tasks Is Nothing Then
-        Else
+        If Tasks IsNot Nothing Then
             For I = 0 To Tasks.Length - 1
                 If Tasks(I).Type = 0 Then
                     If Tasks(I).WhenDate.Year = Date.Now.Year And Tasks(I).WhenDate.Month = Date.Now.Month And Tasks(I).WhenDate.Day = Date.Now.Day And Tasks(I).WhenDate.Hour = Date.Now.Hour And Tasks(I).WhenDate.Minute = Date.Now.Minute Then
