@@ -66,7 +66,7 @@ Public Class frmMain
         Dim Task As mdlTasks.Task
         ' Counts every task, so each row's Tag is the task's position in mdlTasks.Tasks. Any
         ' removal shifts these positions, so the list must be rebuilt afterwards.
-        Dim a As Integer = 0
+        Dim TaskIndex As Integer = 0
         lsvTasks.Items.Clear()
         clnCalendar.RemoveAllBoldedDates()
         If mdlTasks.Tasks Is Nothing = True Then
@@ -83,14 +83,14 @@ Public Class frmMain
             End If
             With lsvTasks.Items.Add(Task.Name)
                 ' Tag is set before Checked because the ItemCheck handler reads Tag.
-                .Tag = a
+                .Tag = TaskIndex
                 If Task.Enabled = False Then .ForeColor = Color.Gray
                 .Checked = Task.Enabled
                 .SubItems.Add(mdlTasks.TimeToString(Task.Type, Task.WhenDate))
                 .SubItems.Add(mdlTasks.ActionToString(Task.TaskType, Task.ActionType))
 
             End With
-            a += 1
+            TaskIndex += 1
         Next
         clnCalendar.UpdateBoldedDates()
         ' The handler ignores its arguments; this refreshes the calendar list for the current
@@ -205,7 +205,7 @@ Public Class frmMain
 
     Private Sub clnCalendar_DateSelected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles clnCalendar.DateSelected
         Dim Task As mdlTasks.Task
-        Dim a As Integer = 0
+        Dim TaskIndex As Integer = 0
         lsvTasksCal.Items.Clear()
         If mdlTasks.Tasks Is Nothing = True Then Exit Sub
         For Each Task In Tasks
@@ -213,15 +213,15 @@ Public Class frmMain
             ' time.
             If (Task.Type = 0 Or Task.Type = 1) And Task.WhenDate.Year = clnCalendar.SelectionRange.Start.Year And Task.WhenDate.Month = clnCalendar.SelectionRange.Start.Month And Task.WhenDate.Day = clnCalendar.SelectionRange.Start.Day Then
                 With lsvTasksCal.Items.Add(Task.Name)
-                    ' a also counts tasks that are not shown, so Tag stays a position in Tasks and
-                    ' not a row number.
-                    .Tag = a
+                    ' TaskIndex also counts tasks that are not shown, so Tag stays a position in
+                    ' Tasks and not a row number.
+                    .Tag = TaskIndex
                     If Task.Enabled = False Then .ForeColor = Color.Gray
                     .Checked = Task.Enabled
                     .SubItems.Add(mdlTasks.ActionToString(Task.TaskType, Task.ActionType))
                 End With
             End If
-            a += 1
+            TaskIndex += 1
         Next
         ' The list was just cleared, so nothing is selected here and Edit/Remove end up disabled.
         If lsvTasksCal.SelectedItems.Count = 0 Then
