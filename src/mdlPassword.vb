@@ -34,8 +34,7 @@ Module mdlPassword
         If objRegistry IsNot Nothing Then
             objRegistry.SetValue("StartupObject", EncryptPassword(Password))
         Else
-            Registry.CurrentUser.CreateSubKey("Software\TasksScheduler").Close()
-            objRegistry = Registry.CurrentUser.OpenSubKey("Software\TasksScheduler", True)
+            objRegistry = Registry.CurrentUser.CreateSubKey("Software\TasksScheduler")
             objRegistry.SetValue("StartupObject", EncryptPassword(Password))
         End If
         objRegistry.Close()
